@@ -31,6 +31,9 @@ Module PZG_Mod
     Public Kontynuacja As Boolean
     Public Const mmS = " mm"
     Public Const Pi2 = PI / 2
+    ' Headings of the wall pieces in PZG_CP2, walking the centreline counter-clockwise.
+    Public Const rd90 = PI / 2, pi180 = PI, pi2d3 = 3 * PI / 2, pi4 = 2 * PI
+    Public Const pi180d270 = 5 * PI / 2, pi2pi180 = 5 * PI / 2
     Public Geo(21, 5), tusze(21) As Single
     Public Taw(8, 17) As Single
     Public Opi(21, 7) As Integer

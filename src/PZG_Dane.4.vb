@@ -461,7 +461,8 @@ Partial Public Class PZG_Dane
 
     ''' <summary>
     ''' This runs on Disposed, and cmdKoniec also disposes, so cleanup can run twice. The Exists
-    ''' checks stop Kill from throwing on the second pass.
+    ''' checks stop Kill from throwing on the second pass. It must not dispose or close the form
+    ''' again: Mono raises Disposed on every Dispose, which would recurse.
     ''' </summary>
     Private Sub PZG_Dane_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
@@ -473,8 +474,6 @@ Partial Public Class PZG_Dane
         If Demover = True Then
             If IO.File.Exists(P1S & "\PZG_ZGI.txt") Then Kill(P1S & "\PZG_ZGI.txt")
         End If
-        Dispose()
-        Me.Close()
     End Sub
 
     Private Sub Picture5_00_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _

@@ -2,7 +2,9 @@ Public Class PZG_Tplus
 
     Private Sub PZG_Tplus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "t+"
-        Picture1.Image = Image.FromFile(P1S + "\PZGrys2.bmp")
+        ' New Bitmap opens the path as Image.Save wrote it; under MONO_IOMAP Image.FromFile first
+        ' looks for the mapped path and fails.
+        Picture1.Image = New Bitmap(P1S + "\PZGrys2.bmp")
         Me.Width = Picture1.Width + 60
         cmdDalej.Left = Me.Width - 150
         cmdWroc.Text = Msgtxt(22)
@@ -21,8 +23,8 @@ Public Class PZG_Tplus
     Private Sub cmdWroc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWroc.Click
         Kontynuacja = False
         Picture1.Image.Dispose()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
 
@@ -39,7 +41,7 @@ Public Class PZG_Tplus
         tplus = w
         Taw(Nr_rys, 4) = tplus
         Picture1.Image.Dispose()
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 End Class

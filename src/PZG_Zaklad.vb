@@ -142,8 +142,8 @@ Public Class PZG_Zaklad
     Private Sub cmdWroc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWroc.Click
         ' False tells the caller the dialog was left without saving.
         Kontynuacja = False
-        Me.Dispose()
         Me.Close()
+        Me.Dispose()
     End Sub
 
     ''' <summary>

@@ -504,7 +504,7 @@ Public Class NosPla_Wyniki
                         HrysZ = ",104.5"
                         Wiersz = "Zwz7"
                         kan.WriteLine("3,140.," + NaszFor(Aktywymz, "##0.0") + ",1,1.7,3.5,1.,0.,0,0,0,400,5")
-                        kan.WriteLine("Z = " + Format(Zak(3) * 1000 * L, "###0") + " mm")
+                        kan.WriteLine("Z = " + Format(Zak(4) * 1000 * L, "###0") + " mm")
                         Numer_programu = 6
                 End Select
 

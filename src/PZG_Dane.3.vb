@@ -315,9 +315,9 @@ Partial Public Class PZG_Dane
                     Case 0, 3, 6
                         P_5(Uklad).BorderStyle = BorderStyle.None
                     Case Else
-                        P_5(Uklad + 10).BorderStyle = BorderStyle.None
+                        P_5(Uklad + 11).BorderStyle = BorderStyle.None
                 End Select
-            Case 5 To 13
+            Case 5 To 14
                 P_5(Uklad - 4).BorderStyle = BorderStyle.None
         End Select
         ' Shapes 0, 3 and 6 show P_5(0) to P_5(10) and all eleven options. Every other shape shows
@@ -374,9 +374,9 @@ Partial Public Class PZG_Dane
                     Case 0, 3, 6
                         P_5(Uklad).BorderStyle = BorderStyle.Fixed3D
                     Case Else
-                        P_5(Uklad + 10).BorderStyle = BorderStyle.Fixed3D
+                        P_5(Uklad + 11).BorderStyle = BorderStyle.Fixed3D
                 End Select
-            Case 5 To 13
+            Case 5 To 14
                 P_5(Uklad - 4).BorderStyle = BorderStyle.Fixed3D
         End Select
 

@@ -262,7 +262,7 @@ L0:
         Print(1, NaszFor(GG, "####0.0"), "G", Ctrl)
         Print(1, NaszFor(D, "####0.0"), "D*", Ctrl)
         Print(1, NaszFor(R, "###0.00"), "R", Ctrl)
-        Print(1, NaszFor(t, "###0.0"), "t", Ctrl)
+        Print(1, NaszFor(t, "###0.00"), "t", Ctrl)
         Print(1, NaszFor(tplus, "###0.00"), "tplus", Ctrl)
         Print(1, NaszFor(c, "####0.0"), "c", Ctrl)
         Print(1, "12.0" + "   d1*", Ctrl)

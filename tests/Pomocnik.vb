@@ -12,6 +12,8 @@ Module Pomocnik
     Private ReadOnly Zadania As New Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Watek As Thread = Uruchom()
     Private Szablony As Dictionary(Of String, Byte())
+    ''' <summary>What the windows said while the main window started.</summary>
+    Public NaStarcie As List(Of String)
     ''' <summary>The program's default form instances.</summary>
     ReadOnly Property Okna As Global.PlatwieZG7_v15.My.MyProject.MyForms
         Get
@@ -59,38 +61,42 @@ Module Pomocnik
     Function Odpowiadaj(ByVal dzialanie As Action, ByVal ParamArray odpowiedzi() As Object) As List(Of String)
         Dim widziane As New List(Of String)
         Dim kolejne As New Queue(Of Object)(odpowiedzi)
-        Dim zajete As New HashSet(Of Form)
+        Dim zajete As New HashSet(Of Form), skonczone As New HashSet(Of Form)
         Using zegar As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler zegar.Tick,
                 Sub()
                     Dim okno = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                    If okno Is Nothing OrElse zajete.Contains(okno) Then Return
+                    If okno Is Nothing OrElse zajete.Contains(okno) OrElse skonczone.Contains(okno) Then Return
                     zajete.Add(okno)
-                    If kolejne.Count = 0 Then
-                        widziane.Add("nieoczekiwane: " & Tresc(okno))
-                        okno.Close()
-                    Else
-                        widziane.Add(Tresc(okno))
-                        Dim odp = kolejne.Dequeue()
-                        If TypeOf odp Is String Then
-                            Przycisk(okno, CStr(odp)).PerformClick()
-                        Else
-                            DirectCast(odp, Action(Of Form))(okno)
-                        End If
-                    End If
-                    zajete.Remove(okno)
+                    widziane.Add(If(kolejne.Count = 0, "nieoczekiwane: ", "") & Tresc(okno))
+                    Dim odp = If(kolejne.Count = 0, Nothing, kolejne.Dequeue())
+                    ' Answered from the message loop, not from inside the timer, so that a window it
+                    ' opens in turn is answered too; a window that opened none is done with.
+                    okno.BeginInvoke(New MethodInvoker(
+                        Sub()
+                            Dim przed = widziane.Count
+                            If odp Is Nothing Then
+                                okno.Close()
+                            ElseIf TypeOf odp Is String Then
+                                Przycisk(okno, CStr(odp)).PerformClick()
+                            Else
+                                DirectCast(odp, Action(Of Form))(okno)
+                            End If
+                            If widziane.Count = przed Then skonczone.Add(okno)
+                            zajete.Remove(okno)
+                        End Sub))
                 End Sub
             zegar.Start()
             dzialanie()
         End Using
-        Assert.Equal(odpowiedzi.Length, widziane.Count)
+        Assert.True(odpowiedzi.Length = widziane.Count, String.Join(" / ", widziane))
         Return widziane
     End Function
 
     Private Function Tresc(ByVal okno As Form) As String
         If Not okno.GetType().Name.Contains("MessageBox") Then Return okno.Text
         Return String.Join(" | ", From p In okno.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                                  Where p.FieldType Is GetType(String) Select CStr(p.GetValue(okno)))
+                                  Where p.FieldType Is GetType(String) AndAlso p.GetValue(okno) <> "" Select CStr(p.GetValue(okno)))
     End Function
 
     Function Przycisk(ByVal okno As Control, ByVal tekst As String) As Button
@@ -101,6 +107,25 @@ Module Pomocnik
         Next
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' Presses the check button on good data: the no-key message, then the section preview's
+    ''' OK, then whatever else is given; returns the results window.
+    ''' </summary>
+    Function Sprawdz(ByVal d As PZG_Dane, ByVal ParamArray dalej() As Object) As NosPla_Wyniki
+        Odpowiadaj(AddressOf d.cmdOblicz.PerformClick, New Object() {"OK", "OK"}.Concat(dalej).ToArray())
+        Return Okna.NosPla_Wyniki
+    End Function
+
+    Function Raport(Optional ByVal poOknie As NosPla_Wyniki = Nothing) As String
+        Return IO.File.ReadAllText(Plik("PZG.wyd"))
+    End Function
+
+    ''' <summary>Types a value into a dialog's field and presses its OK.</summary>
+    Sub Wpisz(ByVal okno As Form, ByVal pole As String, ByVal wartosc As String)
+        okno.Controls.Find(pole, True)(0).Text = wartosc
+        Przycisk(okno, "OK").PerformClick()
+    End Sub
 
     ''' <summary>Clicks a control that has no PerformClick, such as a picture.</summary>
     Sub Kliknij(ByVal c As Control)
@@ -115,6 +140,8 @@ Module Pomocnik
         For Each okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
             okno.Dispose()
         Next
+        ' Takes up the quit message that Application.Exit leaves behind.
+        Application.DoEvents()
         If Szablony Is Nothing Then
             Szablony = New Dictionary(Of String, Byte())
             For Each nazwa As String In {"PZG.cfg", "Platusz.cfg"}
@@ -125,7 +152,7 @@ Module Pomocnik
             IO.File.WriteAllBytes(Plik(szablon.Key), szablon.Value)
         Next
         Dim dane = Okna.PZG_Dane
-        Odpowiadaj(AddressOf dane.Show, "OK")
+        NaStarcie = Odpowiadaj(AddressOf dane.Show, "OK")
         Return dane
     End Function
 End Module

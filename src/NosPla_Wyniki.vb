@@ -598,6 +598,12 @@ Public Class NosPla_Wyniki
         ' Minimum is not reset here; it keeps the value set on load.
         VScrollBar1.Maximum = Picture2.Height - Height + 50
 
+        ' A print button may have left another mode in W_KK.txt; -20 asks for the preview again.
+        FileOpen(1, P1S + "\W_KK.txt", OpenMode.Output)
+        Print(1, "-20, 0.85, 0.4, 0.9" + vbCrLf)
+        Print(1, P1S + "\PZG.wyd" + vbCrLf)
+        Print(1, P1S + "\PZG1.wyd")
+        FileClose(1)
         pid = Shell(Chr(34) + P1S + "\W98_PRT.exe" + Chr(34) + " " + Chr(34) + P1S + "\W_KK.txt" + Chr(34), AppWinStyle.Hide, True, 10000)
 
         fs = New FileStream(P1S + "\$a2.emf", FileMode.Open, FileAccess.Read)

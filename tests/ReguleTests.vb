@@ -115,4 +115,15 @@ Public Class ReguleTests
                Assert.Equal(900 / 6000.0F, Zak(6), 5)
            End Sub)
     End Sub
+
+    <Fact>
+    Sub Recompute_AfterSavingEmf_RefreshesThePreview()
+        UI(Sub()
+               Dim w = Sprawdz(Start())
+               w.ToolStripButton3.PerformClick()
+               IO.File.Delete(Plik("$a2.emf"))
+               w.ToolStripButton5.PerformClick()
+               Assert.True(IO.File.Exists(Plik("$a2.emf")))
+           End Sub)
+    End Sub
 End Class

@@ -117,7 +117,7 @@ Module Pomocnik
         Return Okna.NosPla_Wyniki
     End Function
 
-    Function Raport(Optional ByVal poOknie As NosPla_Wyniki = Nothing) As String
+    Function Raport() As String
         Return IO.File.ReadAllText(Plik("PZG.wyd"))
     End Function
 

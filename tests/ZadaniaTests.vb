@@ -57,7 +57,8 @@ Public Class ZadaniaTests
                Dim d = Start()
                d.Option1_1.Checked = True
                Assert.Equal({280.0F, 1.0F}, {fyb, CSng(Index_Stali)})
-               Assert.Contains("Stal: S280", Raport(Sprawdz(d)))
+               Sprawdz(d)
+               Assert.Contains("Stal: S280", Raport())
            End Sub)
     End Sub
 

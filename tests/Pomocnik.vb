@@ -22,6 +22,7 @@ Module Pomocnik
     End Property
 
     Private Function Uruchom() As Thread
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() UI(AddressOf Zamknij)
         Dim w As New Thread(Sub()
                                 For Each praca In Zadania.GetConsumingEnumerable()
                                     praca()
@@ -133,13 +134,23 @@ Module Pomocnik
     End Sub
 
     ''' <summary>
+    ''' Disposes the dialogs before the windows that own them, then those windows, so that none is
+    ''' left for a finalizer (Mono's fails on a form whose owner is gone).
+    ''' </summary>
+    Private Sub Zamknij()
+        With Okna
+            .PZG_Blad = Nothing : .PZG_CP2 = Nothing : .PZG_Tarcza = Nothing : .PZG_Tplus = Nothing
+            .PZG_Tytul = Nothing : .PZG_ZB1B2 = Nothing : .PZG_Zaklad = Nothing
+            .NosPla_Wyniki = Nothing : .PZG_Dane = Nothing
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Closes whatever the last test left open, puts back the shipped settings and starts the main
     ''' window, answering the licence message.
     ''' </summary>
     Function Start() As PZG_Dane
-        For Each okno As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            okno.Dispose()
-        Next
+        Zamknij()
         ' Takes up the quit message that Application.Exit leaves behind.
         Application.DoEvents()
         If Szablony Is Nothing Then

@@ -22,9 +22,10 @@ Public Class PZG_Tplus
 
     Private Sub cmdWroc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWroc.Click
         Kontynuacja = False
-        Picture1.Image.Dispose()
+        Dim obraz As Image = Picture1.Image
         Me.Close()
         Me.Dispose()
+        obraz.Dispose()
     End Sub
 
 
@@ -40,8 +41,10 @@ Public Class PZG_Tplus
         Kontynuacja = True
         tplus = w
         Taw(Nr_rys, 4) = tplus
-        Picture1.Image.Dispose()
+        ' The image is let go after the form: Mono lays the form out again while disposing it.
+        Dim obraz As Image = Picture1.Image
         Me.Close()
         Me.Dispose()
+        obraz.Dispose()
     End Sub
 End Class

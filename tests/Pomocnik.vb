@@ -63,6 +63,7 @@ Module Pomocnik
         Dim widziane As New List(Of String)
         Dim kolejne As New Queue(Of Object)(odpowiedzi)
         Dim zajete As New HashSet(Of Form), skonczone As New HashSet(Of Form)
+        Dim blad As ExceptionDispatchInfo = Nothing
         Using zegar As New Windows.Forms.Timer With {.Interval = 100}
             AddHandler zegar.Tick,
                 Sub()
@@ -76,13 +77,19 @@ Module Pomocnik
                     okno.BeginInvoke(New MethodInvoker(
                         Sub()
                             Dim przed = widziane.Count
-                            If odp Is Nothing Then
-                                okno.Close()
-                            ElseIf TypeOf odp Is String Then
-                                Przycisk(okno, CStr(odp)).PerformClick()
-                            Else
-                                DirectCast(odp, Action(Of Form))(okno)
-                            End If
+                            ' What an answer throws would end the program; BeginInvoke would keep it,
+                            ' so it is passed on.
+                            Try
+                                If odp Is Nothing Then
+                                    okno.Close()
+                                ElseIf TypeOf odp Is String Then
+                                    Przycisk(okno, CStr(odp)).PerformClick()
+                                Else
+                                    DirectCast(odp, Action(Of Form))(okno)
+                                End If
+                            Catch ex As Exception
+                                If blad Is Nothing Then blad = ExceptionDispatchInfo.Capture(ex)
+                            End Try
                             If widziane.Count = przed Then skonczone.Add(okno)
                             zajete.Remove(okno)
                         End Sub))
@@ -90,6 +97,7 @@ Module Pomocnik
             zegar.Start()
             dzialanie()
         End Using
+        If blad IsNot Nothing Then blad.Throw()
         Assert.True(odpowiedzi.Length = widziane.Count, String.Join(" / ", widziane))
         Return widziane
     End Function

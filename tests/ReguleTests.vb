@@ -117,6 +117,23 @@ Public Class ReguleTests
     End Sub
 
     <Fact>
+    Sub TPlus_NotAboveT_IsRefusedAndTheDialogGoesOn()
+        UI(Sub()
+               Dim d = Start()
+               d.optUklad_5.Checked = True
+               Dim grubosc = Function(w As String) New Action(Of Form)(
+                   Sub(z)
+                       z.Controls.Find("Text1", True)(0).Text = w
+                       Przycisk(z, "Dalej").PerformClick()
+                   End Sub)
+               Dim said = Odpowiadaj(AddressOf d.cmdOblicz.PerformClick, "OK", "OK", grubosc("1.5"), "OK", grubosc("3.4"))
+               Assert.Contains(MsgBl(18), said(3))
+               Assert.Equal(3.4F, tplus)
+               Assert.True(Okna.NosPla_Wyniki.Visible)
+           End Sub)
+    End Sub
+
+    <Fact>
     Sub Recompute_AfterSavingEmf_RefreshesThePreview()
         UI(Sub()
                Dim w = Sprawdz(Start())

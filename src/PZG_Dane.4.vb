@@ -466,6 +466,11 @@ Partial Public Class PZG_Dane
     ''' </summary>
     Private Sub PZG_Dane_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
+        ' Both exits end here (the results window's through Application.Exit). The dialogs are
+        ' disposed now, so that Mono's finalizer does not do it later, laying out a dialog that
+        ' still owns its message after its pictures are gone.
+        PZG_Blad = Nothing : PZG_CP2 = Nothing : PZG_Tarcza = Nothing : PZG_Tplus = Nothing
+        PZG_Tytul = Nothing : PZG_ZB1B2 = Nothing : PZG_Zaklad = Nothing
         Call Zapisz_cfg()
         If IO.File.Exists(P1S & "\PZGrys1.bmp") Then Kill(P1S & "\PZGrys1.bmp")
         If IO.File.Exists(P1S & "\PZGrys2.bmp") Then Kill(P1S & "\PZGrys2.bmp")

@@ -134,6 +134,29 @@ Public Class ReguleTests
     End Sub
 
     <Fact>
+    Sub Exit_FromEitherWindow_LeavesNoDialogToTheFinalizer()
+        ' A dialog left owning its message is disposed by Mono's finalizer, which lays it out again
+        ' after its pictures are gone.
+        UI(Sub()
+               Dim uzyta As Form = Nothing
+               Dim tarcza = New Action(Of Form)(Sub(okno)
+                                                    uzyta = okno
+                                                    DirectCast(okno, PZG_Tarcza).cmdOblicz.PerformClick()
+                                                    DirectCast(okno, PZG_Tarcza).cmdExit.PerformClick()
+                                                End Sub)
+               Dim w = Sprawdz(Start())
+               Odpowiadaj(AddressOf w.ToolStripButton8.PerformClick, tarcza, "OK")
+               w.ToolStripButton10.PerformClick()
+               Assert.True(uzyta.IsDisposed)
+               Dim d = Start()
+               Odpowiadaj(AddressOf Sprawdz(d).ToolStripButton8.PerformClick, tarcza, "OK")
+               Okna.NosPla_Wyniki.ToolStripButton4.PerformClick()
+               d.cmdKoniec.PerformClick()
+               Assert.True(uzyta.IsDisposed)
+           End Sub)
+    End Sub
+
+    <Fact>
     Sub Recompute_AfterSavingEmf_RefreshesThePreview()
         UI(Sub()
                Dim w = Sprawdz(Start())

@@ -299,16 +299,17 @@ Partial Public Class PZG_Dane
         Text2_2.Text = Format(Taw(Nr_rys, 16), "0.00")
         Text2_3.Text = Format(Taw(Nr_rys, 17), "0.000")
 
-        ' All layout pictures and options are hidden, and then only the set for this shape is
-        ' shown.
+        ' All layout pictures and options are hidden and every highlight cleared, whichever
+        ' family set it, and then only the set for this shape is shown.
         For i = 0 To 15
             P_5(i).Visible = False
+            P_5(i).BorderStyle = BorderStyle.None
         Next i
         For i = 0 To 10
             OpU(i).Visible = False
         Next i
-        ' Clears the highlight for the current Uklad using the new shape's numbering, before Uklad
-        ' is remapped.
+        ' Clears the highlight for the current Uklad using the new shape's numbering; the loop
+        ' above has cleared it already, with any highlight left from the other family.
         Select Case Uklad
             Case 0 To 4
                 Select Case Nr_rys

@@ -65,6 +65,9 @@ Public Class ReguleTests
                Assert.Equal({BorderStyle.None, BorderStyle.Fixed3D},
                             {d.Picture5_10.BorderStyle, d.Picture5_20.BorderStyle})
                Kliknij(d.Picture1_0)
+               ' The highlight set at start, under the other family, is gone too.
+               Assert.Equal({d.Picture5_2}, From p As PictureBox In d.GroupBox1.Controls.OfType(Of PictureBox)()
+                                            Where p.BorderStyle = BorderStyle.Fixed3D)
                d.optUklad_10.Checked = True
                Kliknij(d.Picture1_6)
                Assert.Equal(14, Uklad)

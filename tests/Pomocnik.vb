@@ -142,15 +142,11 @@ Module Pomocnik
     End Sub
 
     ''' <summary>
-    ''' Disposes the dialogs before the windows that own them, then those windows, so that none is
-    ''' left for a finalizer (Mono's fails on a form whose owner is gone).
+    ''' Disposes the windows, and through the data window's Disposed handler the dialogs, as the
+    ''' program's exit does, so that none is left for Mono's finalizer.
     ''' </summary>
     Private Sub Zamknij()
-        With Okna
-            .PZG_Blad = Nothing : .PZG_CP2 = Nothing : .PZG_Tarcza = Nothing : .PZG_Tplus = Nothing
-            .PZG_Tytul = Nothing : .PZG_ZB1B2 = Nothing : .PZG_Zaklad = Nothing
-            .NosPla_Wyniki = Nothing : .PZG_Dane = Nothing
-        End With
+        Okna.NosPla_Wyniki = Nothing : Okna.PZG_Dane = Nothing
     End Sub
 
     ''' <summary>

@@ -308,19 +308,6 @@ Partial Public Class PZG_Dane
         For i = 0 To 10
             OpU(i).Visible = False
         Next i
-        ' Clears the highlight for the current Uklad using the new shape's numbering; the loop
-        ' above has cleared it already, with any highlight left from the other family.
-        Select Case Uklad
-            Case 0 To 4
-                Select Case Nr_rys
-                    Case 0, 3, 6
-                        P_5(Uklad).BorderStyle = BorderStyle.None
-                    Case Else
-                        P_5(Uklad + 11).BorderStyle = BorderStyle.None
-                End Select
-            Case 5 To 14
-                P_5(Uklad - 4).BorderStyle = BorderStyle.None
-        End Select
         ' Shapes 0, 3 and 6 show P_5(0) to P_5(10) and all eleven options. Every other shape shows
         ' P_5(11) to P_5(15) and options 0 to 4.
         Select Case Nr_rys_wym

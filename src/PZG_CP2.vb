@@ -116,7 +116,7 @@ M31:
         ' No jak teraz szukać Alfy, i to w tym przekroju!
         H1 = (H - 2 * D - EE - t) / 2
         alfa = Math.Atan(H1 / Fm)
-        Gm = GG - 0.5 * t * (1 + Math.Cos(alfa))
+        Gm = GG - 0.5 * t * (1 + Math.Cos(alfa_odr))
         'promienie: + Ale pamętaj o tym naprawić przy obracaniu się will! i to teraz mam już prawie zrobione**...
         If Row_prom = 0 Then r1 = Rrr(1) + t / 2 : r2 = Rrr(2) + t / 2 : R3 = Rrr(3) + t / 2 : r4 = Rrr(4) + t / 2 Else r1 = rm : r2 = rm : R3 = rm : r4 = rm
         ' Ale policzmy trzeba najpierw jeszcze dwie wartości pośrednie:
@@ -283,7 +283,7 @@ M10:
 M1112:
         'Jakoś wkradł się ten błąd, że wisiał po modyfikacji! Najwyraźniej nie poprawiłem wersji :(
         If TypProf = 11 Then alfa_odr = 0
-        B1 = B - t : B2 = D - t : cm = c - 0.5 * t * Math.Sin(alfa_odr)
+        B1 = B - t : B2 = D - t : cm = c - 0.5 * t * (1 + Math.Sin(alfa_odr))
         If Row_prom = 0 Then r1 = Rrr(1) + t / 2 Else r1 = rm
         b1g = B - 0.5 * t * (1 + Math.Cos(alfa_odr))
         b1d = D - 0.5 * t * (1 + Math.Cos(alfa_odr))

@@ -56,6 +56,22 @@ Public Class ReguleTests
     End Sub
 
     <Fact>
+    Sub Section_LipEndsLieTheirGivenDepthFromTheFlangeFace()
+        ' The preview's centreline: a lip's far corner lies c (type 11) or G (type 31) from the
+        ' outer face of its flange.
+        UI(Sub()
+               Dim d = Start()
+               Odpowiadaj(AddressOf d.cmdOblicz.PerformClick, "OK", "Wróć")
+               Assert.Equal(11, TypProf)
+               Assert.Equal(c, Geo(9, 4) - (Geo(7, 2) - t / 2), 3)
+               ' The web's slope differs from the lip's angle of 30 degrees.
+               Kliknij(d.Picture1_5)
+               Odpowiadaj(AddressOf d.cmdOblicz.PerformClick, "OK", "Wróć")
+               Assert.Equal(GG, Geo(5, 2) + t / 2 - (Geo(1, 2) - t / 2 * Math.Cos(alfa_odr)), 3)
+           End Sub)
+    End Sub
+
+    <Fact>
     Sub ProfileChange_KeepsOneLayoutHighlighted()
         UI(Sub()
                Dim d = Start()

@@ -283,7 +283,7 @@ L0:
         Print(1, NaszFor(alfa_odg, "####0.0"), "alfa*", Ctrl)
         Print(1, "3.1" + "            C100 - grawitacja", Ctrl)
         Print(1, "1.7" + "            C100 - unoszenie", Ctrl)
-        Print(1, k1016, "k10_16", Ctrl)
+        Print(1, NaszFor(k1016, "##0.0"), "k10_16", Ctrl)
         Print(1, "0" + "               sposób mocowania", Ctrl)
         Print(1, "2.46" + "           Ie", Ctrl)
         Print(1, "0.7" + "            tb", Ctrl)

@@ -62,10 +62,10 @@ Public Class PZG_Tarcza
 
     Public Sub ZapiszT_cfg()
         FileOpen(1, P1S & "\Platusz.cfg", OpenMode.Output)
-        PrintLine(1, CStr(tbl) & "    tbl")
-        PrintLine(1, CStr(hbl) & "    hbl")
-        PrintLine(1, CStr(abl) & "    abl")
-        PrintLine(1, CStr(broof) & "  broof")
+        PrintLine(1, NaszFor(tbl, "#0.00") & "    tbl")
+        PrintLine(1, NaszFor(hbl, "###0.0") & "    hbl")
+        PrintLine(1, NaszFor(abl, "####0") & "    abl")
+        PrintLine(1, NaszFor(broof, "#####0") & "  broof")
         If optFalda_0.Checked Then
             PrintLine(1, "0        każda")
         Else

@@ -50,6 +50,17 @@ Module Pomocnik
         If blad IsNot Nothing Then blad.Throw()
     End Sub
 
+    ''' <summary>Runs the steps under Polish settings, whose decimal separator is a comma.</summary>
+    Sub PoPolsku(ByVal kroki As Action)
+        Dim przed = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pl-PL")
+        Try
+            kroki()
+        Finally
+            Thread.CurrentThread.CurrentCulture = przed
+        End Try
+    End Sub
+
     Function Plik(ByVal nazwa As String) As String
         Return IO.Path.Combine(Application.StartupPath, nazwa)
     End Function

@@ -10,12 +10,14 @@ Public Class ZadaniaTests
                Assert.Equal("200.0", d.Text4_1.Text)
                Assert.Equal("Hala magazynowa", d.Text3_0.Text)
                Assert.True(IO.File.Exists(Plik("Z_Zakl.dan")))
-               ' What Zapisz_cfg writes, Czytaj_cfg reads back.
-               L = 7.25 : t = 1.75 : Taw(5, 17) = 1.125 : Nagl6 = "Nowy"
-               Zapisz_cfg()
-               L = 0 : t = 0 : Taw(5, 17) = 0 : Nagl6 = ""
-               Czytaj_cfg()
-               Assert.Equal({7.25F, 1.75F, 1.125F}, {L, t, Taw(5, 17)})
+               ' What Zapisz_cfg writes, Czytaj_cfg reads back, also under a decimal comma.
+               PoPolsku(Sub()
+                            L = 7.25 : t = 1.75 : Taw(5, 17) = 1.125 : k1016 = 2.5 : Nagl6 = "Nowy"
+                            Zapisz_cfg()
+                            L = 0 : t = 0 : Taw(5, 17) = 0 : k1016 = 0 : Nagl6 = ""
+                            Czytaj_cfg()
+                        End Sub)
+               Assert.Equal({7.25F, 1.75F, 1.125F, 2.5F}, {L, t, Taw(5, 17), k1016})
                Assert.Equal("Nowy", Nagl6)
            End Sub)
     End Sub
@@ -183,19 +185,23 @@ Public Class ZadaniaTests
 
     <Fact>
     Sub Sheeting_ComputesStiffnessAndAddsSection()
-        UI(Sub()
+        ' Under Polish settings, as its users have them.
+        UI(Sub() PoPolsku(Sub()
                Dim w = Sprawdz(Start())
                Odpowiadaj(AddressOf w.ToolStripButton8.PerformClick,
                           New Action(Of Form)(Sub(okno)
                               Dim tarcza = DirectCast(okno, PZG_Tarcza)
-                              tarcza.Text1.Text = "0.75" : tarcza.Text2.Text = "50" : tarcza.Text4.Text = "8000"
+                              tarcza.Text1.Text = "0,75" : tarcza.Text2.Text = "50" : tarcza.Text4.Text = "8000"
                               tarcza.cmdOblicz.PerformClick()
                               tarcza.cmdDopisz.PerformClick()
                           End Sub), "OK")
                Assert.Equal(1 * 0.75 ^ 1.5 * 250 * 1500 / 50, S, 1)
                Assert.StartsWith("0.75    tbl", IO.File.ReadAllText(Plik("Platusz.cfg")))
                Assert.Contains(Msgtxt(61), Raport())
-           End Sub)
+               ' The next opening reads the thickness back whole.
+               Okna.PZG_Tarcza.CzytajT_cfg()
+               Assert.Equal({0.75F, 50.0F}, {tbl, hbl})
+           End Sub))
     End Sub
 
     <Fact>

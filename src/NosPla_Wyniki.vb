@@ -105,14 +105,17 @@ Public Class NosPla_Wyniki
         ' The read order must match the layout of PZG_ZGI.txt: TH, CF, Nw, M, V. LineInput then
         ' discards the rest of that line before Sztyw_ta is read. Only index 1 of each array is
         ' used.
-        Input(1, TH(1))
-        Input(1, CF(1))
-        Input(1, Nw(1))
-        Input(1, M(1))
-        Input(1, V(1))
-        Wiersz = LineInput(1)
-        Input(1, Sztyw_ta)
-        FileClose(1)
+        Try
+            Input(1, TH(1))
+            Input(1, CF(1))
+            Input(1, Nw(1))
+            Input(1, M(1))
+            Input(1, V(1))
+            Wiersz = LineInput(1)
+            Input(1, Sztyw_ta)
+        Finally
+            FileClose(1)
+        End Try
 
         ' The first pass writes the header to PZG1.wyd and closes it. The second pass writes the
         ' header to PZG.wyd and leaves it open, so everything after the loop goes to PZG.wyd only.
@@ -591,6 +594,9 @@ Public Class NosPla_Wyniki
             Exit Sub
         End If
 
+        ' A non-zero pid means PZG2.exe is still running after 10000 ms, so PZG_ZGI.txt is not yet
+        ' this run's, and the old preview stays.
+        If pid <> 0 Then Exit Sub
         pid = Shell(Chr(34) + P1S + "\PZG2.exe" + Chr(34) + " " + Chr(34) + "PZ" + Chr(34), AppWinStyle.Hide, True, 10000)
         Zapis_dla_98PZG()
 

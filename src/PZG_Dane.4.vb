@@ -402,10 +402,15 @@ Partial Public Class PZG_Dane
         ' the call waits for it, but returns after 10000 ms even if the engine is still running.
         retval = Shell("""" & P1S & "\PZG2.exe"" ""PZ""", 0, True, 10000)
         ' The first value in PZG_ZGI.txt is the engine's status. A negative value aborts silently,
-        ' zero shows MsgBl(17), and a positive value opens the results window.
+        ' zero shows MsgBl(17), and a positive value opens the results window. A non-zero retval
+        ' means the engine is still running and the file is an older run's; that aborts silently too.
+        If retval <> 0 Then Kontynuacja = False : GoTo 101
         FileOpen(1, P1S & "\PZG_ZGI.txt", OpenMode.Input)
-        Input(1, liczba)
-        FileClose(1)
+        Try
+            Input(1, liczba)
+        Finally
+            FileClose(1)
+        End Try
         If liczba < 0 Then
             Kontynuacja = False
             GoTo 101

@@ -177,7 +177,6 @@ Public Class NosPla_Wyniki
 
             kan.WriteLine("3,5.,$-3.3,1,,3.5,1.,0.,0,0,0,400,5")
             kan.WriteLine(Msgtxt(31))
-            kan.WriteLine(Msgtxt(31))
 
             kan.WriteLine("9,10")
             If i = 1 Then kan.Close()
@@ -594,10 +593,10 @@ Public Class NosPla_Wyniki
             Exit Sub
         End If
 
+        pid = Shell(Chr(34) + P1S + "\PZG2.exe" + Chr(34) + " " + Chr(34) + "PZ" + Chr(34), AppWinStyle.Hide, True, 10000)
         ' A non-zero pid means PZG2.exe is still running after 10000 ms, so PZG_ZGI.txt is not yet
         ' this run's, and the old preview stays.
         If pid <> 0 Then Exit Sub
-        pid = Shell(Chr(34) + P1S + "\PZG2.exe" + Chr(34) + " " + Chr(34) + "PZ" + Chr(34), AppWinStyle.Hide, True, 10000)
         Zapis_dla_98PZG()
 
         Picture2.Height = Akty * 5.0

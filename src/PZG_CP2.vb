@@ -520,6 +520,7 @@ cdmkxx:
         g.Clear(SystemColors.ButtonHighlight)  ' Tam pierwsze to ogólny kolor (najwyższy z brzegu)
         rect = New Rectangle(0, 0, m_objObszarRysowania.Width, m_objObszarRysowania.Height)
         rect.Inflate(-2, -2)
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' Picks the drawing window and the pixels-per-mm scale. The limiting direction gets a 15 %
@@ -637,10 +638,11 @@ cdmkxx:
             Next j
         Next i
         Picture1.Invalidate()
+        g.Dispose() : mfsmall.Dispose() : mymfsmall1.Dispose() : myBrush.Dispose() : bBrush.Dispose()
+        blkPen.Dispose() : bluePen6.Dispose() : redPen05.Dispose() : grayPen5.Dispose()
         ' Each load overwrites CPrysrob.bmp in the P1S folder; Bitmap.Save raises an error if that
         ' folder cannot be written.
         Me.m_objObszarRysowania.Save(P1S + "\CPrysrob.bmp", Imaging.ImageFormat.Bmp)
-        g.Dispose()
     End Sub
     ''' <summary>
     ''' Maps x in mm to pixels, with the centroid at the picture's middle shifted 3 pixels right.

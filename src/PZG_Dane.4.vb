@@ -314,19 +314,19 @@ Partial Public Class PZG_Dane
                     Daj_rob1(txtprz, dfakt, t, ">", 60)
                     GoTo 100
                 ElseIf dfakt / B < 0.2 Then
-                    Iblad2 = 13
+                    Iblad2 = 12
                     Daj_rob2(txtprz, dfakt, B, "<", 0.2)
                     GoTo 100
                 ElseIf dfakt / B > 0.6 Then
-                    Iblad2 = 13
+                    Iblad2 = 12
                     Daj_rob2(txtprz, dfakt, B, ">", 0.6)
                     GoTo 100
                 ElseIf c / B < 0.1 Then
-                    Iblad2 = 12
+                    Iblad2 = 13
                     Daj_rob2(txtprz, c, B, "<", 0.1)
                     GoTo 100
                 ElseIf c / B > 0.3 Then
-                    Iblad2 = 12
+                    Iblad2 = 13
                     Daj_rob2(txtprz, c, B, ">", 0.3)
                     GoTo 100
                 End If

@@ -671,7 +671,7 @@ cdmkxx:
     ''' <summary>
     ''' Same as cmdOK except that Kontynuacja is cleared first.
     ''' </summary>
-    Private Sub PictureIco1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdWroc.Click
+    Private Sub cmdWroc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdWroc.Click
         Kontynuacja = False
         Me.Close()
     End Sub

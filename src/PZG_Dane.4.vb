@@ -469,7 +469,7 @@ Partial Public Class PZG_Dane
     ''' checks stop Kill from throwing on the second pass. It must not dispose or close the form
     ''' again: Mono raises Disposed on every Dispose, which would recurse.
     ''' </summary>
-    Private Sub PZG_Dane_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub PZG_Dane_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
 
         ' Both exits end here (the results window's through Application.Exit). The dialogs are
         ' disposed now, so that Mono's finalizer does not do it later, laying out a dialog that
@@ -486,7 +486,7 @@ Partial Public Class PZG_Dane
         End If
     End Sub
 
-    Private Sub Picture5_00_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+    Private Sub Picture5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
         Picture5_0.Click, Picture5_00.Click, Picture5_90.Click, Picture5_7.Click, Picture5_40.Click, Picture5_4.Click, Picture5_6.Click, _
         Picture5_8.Click, Picture5_30.Click, Picture5_3.Click, Picture5_5.Click, Picture5_2.Click, Picture5_9.Click, Picture5_10.Click, _
         Picture5_20.Click, Picture5_1.Click

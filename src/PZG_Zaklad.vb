@@ -20,17 +20,17 @@ Public Class PZG_Zaklad
         Pc1(1) = Picture1 : Pc1(2) = Picture2 : Pc1(3) = Picture4 : Pc1(4) = Picture6
         Pc1(5) = Picture5 : Pc1(6) = Picture7
 
-        Text = MsgTxt(69)
+        Text = Msgtxt(69)
 
         Dim I As Integer, Gr As Integer, Ile1B As String, Ile2B As String
-        Dim Sx0 As String = MsgTxt(68)
-        cmdWroc.Text = MsgTxt(22)
-        cmdOK.Text = "  " & MsgTxt(24)
+        Dim Sx0 As String = Msgtxt(68)
+        cmdWroc.Text = Msgtxt(22)
+        cmdOK.Text = "  " & Msgtxt(24)
 
         For I = 1 To 4
             Lb1(I).Visible = False : Tx1(I).Visible = False : Lb2(I).Visible = False
             ' Field 4 is always the weld size; fields 1 to 3 get a numbered lap caption.
-            If I = 4 Then Lb1(I).Text = MsgTxt(70) Else Lb1(I).Text = MsgTxt(68) & Format(I, "0")
+            If I = 4 Then Lb1(I).Text = Msgtxt(70) Else Lb1(I).Text = Msgtxt(68) & Format(I, "0")
         Next I
 
         For I = 1 To 6

@@ -116,11 +116,11 @@ L0:
     Public Sub Czytaj_Msg()
         Select Case Jezyk
             Case 0
-                Nazwa = P1S + "\\PZGpl.txt"
+                Nazwa = P1S + "\PZGpl.txt"
             Case 1
-                Nazwa = P1S + "\\PZGgb.txt"
+                Nazwa = P1S + "\PZGgb.txt"
             Case 2
-                Nazwa = P1S + "\\PZGru.txt"
+                Nazwa = P1S + "\PZGru.txt"
         End Select
         Msgtxt = System.IO.File.ReadAllLines(Nazwa)
         Czytaj_MsgBl()
@@ -128,11 +128,11 @@ L0:
     Sub Czytaj_MsgBl()
         Select Case Jezyk
             Case 0
-                Nazwa = P1S + "\\PZG_Bl_pl.txt"
+                Nazwa = P1S + "\PZG_Bl_pl.txt"
             Case 1
-                Nazwa = P1S + "\\PZG_Bl_gb.txt"
+                Nazwa = P1S + "\PZG_Bl_gb.txt"
             Case 2
-                Nazwa = P1S + "\\PZG_Bl_ru.txt"
+                Nazwa = P1S + "\PZG_Bl_ru.txt"
         End Select
         MsgBl = System.IO.File.ReadAllLines(Nazwa)
     End Sub
@@ -221,7 +221,7 @@ L0:
         FileClose(1)
     End Sub
     Public Sub Zapisz_cfg()
-        FileOpen(1, P1S + "\" + "\PZG.cfg", OpenMode.Output)
+        FileOpen(1, P1S + "\PZG.cfg", OpenMode.Output)
         Print(1, Jezyk, "Język", Ctrl)
         Print(1, TypProf, "TypPr", Ctrl)
         Print(1, Uklad, "Układ", Ctrl)

@@ -18,8 +18,6 @@ Public Class NosPla_Wyniki
     '== Wywoanie wydruku PlatwieZG_v11 ====================
 
     Private Sub NosPla_Wyniki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pytanie As String
-        pytanie = Now
         Text = Msgtxt(0) + " - " + Msgtxt(38)
         Height = 600
 
@@ -79,11 +77,10 @@ Public Class NosPla_Wyniki
     ''' same open PZG.wyd.
     ''' </summary>
     Private Sub Zapis_dla_98PZG()
-        Dim Wym_stal(30), CF(30), Nw(30), M(30), V(30), q0(30), Nv(30), TH(30) As Single
-        Dim szer, ywym, krok, akt As Single
+        Dim CF(30), Nw(30), M(30), V(30), TH(30) As Single
+        Dim szer, ywym, krok As Single
         Dim Tlo_Nag As Single = 10
-        Dim ColumnHeaders(30), Wiersz, Tekst, Znak_fyb As String
-        Dim NrProgramu(30) As Integer
+        Dim Wiersz, Tekst, Znak_fyb As String
         Dim Numer_programu As Integer
 
         Dim Data_dziennaS As DateTime
@@ -371,7 +368,6 @@ Public Class NosPla_Wyniki
         End Select
         ywym = 116
         krok = 4.4
-        akt = CF(1)
         ' Each ratio prints as 100 * Demo(value) rounded to whole percent. Zero or negative prints
         ' Msgtxt(45) instead.
         If CF(1) > 0 Then

@@ -5,7 +5,7 @@ Public Class PZG_CP2
     Dim Skala As Single, Skalax As Single
     Dim delt As String
     Private Sub PZG_CP2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim zero As Single, NN(10) As Integer, i As Integer, j As Integer, Lok As Integer
+        Dim zero As Single, i As Integer, j As Integer, Lok As Integer
         Me.Text = Msgtxt(21)
         cmdWroc.Text = Msgtxt(22)
         cmdOK.Text = "  " + Msgtxt(24)
@@ -559,7 +559,7 @@ cdmkxx:
     Private Sub Rysowanko()
         ' Tak na rzut oczka, nawet z grubościami (i zaokrągleniami!
         Dim xmi, xma, ymi, yma, roby, x1, y1, x2, y2 As Single
-        Dim i, j, k, Dig As Integer, mfsmall As Font, bkgr, textformat As Object
+        Dim i, j, k, Dig As Integer, mfsmall As Font
         Dig = 6
         mfsmall = New Font("TimesNewRoman", 13)
         Dim myBrush As New SolidBrush(Color.Black)
@@ -575,12 +575,11 @@ cdmkxx:
         Call Skala_rys(Pc_H, Pc_V, xmi, xma, ymi, yma, roby, Skala)
         ' Teraz, co zrobimy w każdej sytuacji (czytaj: każdym rozmiarze:)->
         ' Te dwa nie od rzeczy, troszkę mi zajmują więcej miejsca, niż zawsze wyjdzie, ale zostawmy.
-        Dim ABC As Single = roby
         ' The scale bar is chosen from the section height roby: 1000 mm above 1000, 50 mm up to
         ' 100, and 100 mm otherwise. Example: roby = 250 and Skala = 1.2 put the bar's end at x =
         ' 122 pixels.
-        If ABC > 1000 Then delta = 1000 : delt = "1000" Else _
-        If ABC <= 100 Then delta = 50 : delt = "50" Else delta = 100 : delt = "100"
+        If roby > 1000 Then delta = 1000 : delt = "1000" Else _
+        If roby <= 100 Then delta = 50 : delt = "50" Else delta = 100 : delt = "100"
         ' Positions 300 and 279 are fixed pixels near the bottom of the 308-pixel-high picture set
         ' in the designer.
         g.DrawEllipse(blkPen, 5, 300, 2, 2)
@@ -591,8 +590,8 @@ cdmkxx:
         '************ Reszta, rysuneczka, itd. ***************
         bluePen6.Width = 1
         bluePen6.DashStyle = System.Drawing.Drawing2D.DashStyle.DashDot
-        Dim mymfsmall1 As New Font("arial", CSng(Dig))
-        Dim Leni As Single, X0, Y0 As Single
+        Dim mymfsmall1 As New Font("arial", Dig)
+        Dim X0, Y0 As Single
         X0 = 0 : Y0 = 0
         x1 = fx(X0) : y1 = fy(Y0) : x2 = fx(Int(1.05 * xmax)) : y2 = fy(0)
         g.DrawLine(bluePen6, x1, y1, x2, y2)

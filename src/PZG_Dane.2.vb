@@ -482,8 +482,6 @@ Partial Public Class PZG_Dane
         frmStal.Text = Msgtxt(12)
         Option2_0.Text = Msgtxt(13)
         Option2_1.Text = Msgtxt(14)
-        Label2_10.Text = ""
-        Label2_11.Text = ""
         Label2_10.Text = Msgtxt(15)
 
         Label2_11.Text = Msgtxt(16)

@@ -2,8 +2,6 @@ Imports System.IO
 Partial Public Class PZG_Dane
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub cmdOblicz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOblicz.Click
         Dim kom As String
         Dim war As String
@@ -28,21 +26,21 @@ Partial Public Class PZG_Dane
         D = 0
         ' D is only read when its box is active. Otherwise it stays 0, and the D>0 block below is
         ' skipped.
-        If T4(3) = True Then D = CDbl(CzytajSng(Text4_3.Text)) : Taw(Nr_rys, 3) = D
+        If T4(3) = True Then D = CzytajSng(Text4_3.Text) : Taw(Nr_rys, 3) = D
         If T4(4) = True Then
             ' Drawings 0, 3 and 6 never read EE, so EE keeps whatever value it already had.
             If Nr_rys = 0 Or Nr_rys = 3 Or Nr_rys = 6 Then
             Else
-                EE = CDbl(CzytajSng(Text4_4.Text)) : Taw(Nr_rys, 4) = EE
+                EE = CzytajSng(Text4_4.Text) : Taw(Nr_rys, 4) = EE
             End If
         End If
         If T4(5) = True Then F = CzytajSng(Text4_5.Text) : Taw(Nr_rys, 5) = F
         If T4(6) = True Then GG = CzytajSng(Text4_6.Text) : Taw(Nr_rys, 6) = GG
         R = CzytajSng(Text3_6.Text)
         t = CzytajSng(Text2_5.Text)
-        If T4(7) = True Then c = CDbl(CzytajSng(Text4_7.Text)) : Taw(Nr_rys, 9) = c
+        If T4(7) = True Then c = CzytajSng(Text4_7.Text) : Taw(Nr_rys, 9) = c
         If T4(14) = True Then
-            alfa_odg = CDbl(CzytajSng(Text14.Text))
+            alfa_odg = CzytajSng(Text14.Text)
             ' Degrees are converted to radians for Math.Sin and Math.Cos, e.g. 45° → 0.7854.
             ' Degrees are what get stored in Taw.
             alfa_odr = Math.PI * alfa_odg / 180
